@@ -1,0 +1,64 @@
+Partial Class Flash_Buffer
+	Inherits System.Windows.Forms.Form
+#Region "Windows Form Designer generated code "
+	Public WithEvents _Cell_43 As System.Windows.Forms.TextBox
+	Public WithEvents _Cell_42 As System.Windows.Forms.TextBox
+	Public WithEvents _Cell_41 As System.Windows.Forms.TextBox
+	Public WithEvents _Cell_40 As System.Windows.Forms.TextBox
+	Public WithEvents _Cell_39 As System.Windows.Forms.TextBox
+	Public WithEvents _Cell_38 As System.Windows.Forms.TextBox
+	Public WithEvents _Cell_37 As System.Windows.Forms.TextBox
+	Public WithEvents _Cell_36 As System.Windows.Forms.TextBox
+	Public WithEvents _Cell_35 As System.Windows.Forms.TextBox
+	Public WithEvents _Cell_34 As System.Windows.Forms.TextBox
+	Public WithEvents _Cell_33 As System.Windows.Forms.TextBox
+	Public WithEvents _Cell_32 As System.Windows.Forms.TextBox
+	Public WithEvents _HexText_1 As System.Windows.Forms.TextBox
+	Public WithEvents _Address_1 As System.Windows.Forms.TextBox
+	Public WithEvents _Cell_31 As System.Windows.Forms.TextBox
+	Public WithEvents _Cell_30 As System.Windows.Forms.TextBox
+	Public WithEvents _Cell_29 As System.Windows.Forms.TextBox
+	Public WithEvents _Cell_28 As System.Windows.Forms.TextBox
+	Public WithEvents _Cell_27 As System.Windows.Forms.TextBox
+	Public WithEvents _Cell_26 As System.Windows.Forms.TextBox
+	Public WithEvents _Cell_25 As System.Windows.Forms.TextBox
+	Public WithEvents _Cell_24 As System.Windows.Forms.TextBox
+	Public WithEvents _Cell_23 As System.Windows.Forms.TextBox
+	Public WithEvents _Cell_22 As System.Windows.Forms.TextBox
+	Public WithEvents _Cell_21 As System.Windows.Forms.TextBox
+	Public WithEvents _Cell_20 As System.Windows.Forms.TextBox
+	Public WithEvents _Cell_19 As System.Windows.Forms.TextBox
+	Public WithEvents _Cell_18 As System.Windows.Forms.TextBox
+	Public WithEvents _Cell_17 As System.Windows.Forms.TextBox
+	Public WithEvents _Cell_16 As System.Windows.Forms.TextBox
+	Public WithEvents _HexText_0 As System.Windows.Forms.TextBox
+	Public WithEvents _Address_0 As System.Windows.Forms.TextBox
+	Public WithEvents _Cell_15 As System.Windows.Forms.TextBox
+	Public WithEvents _Cell_14 As System.Windows.Forms.TextBox
+	Public WithEvents _Cell_13 As System.Windows.Forms.TextBox
+	Public WithEvents _Cell_12 As System.Windows.Forms.TextBox
+	Public WithEvents _Cell_11 As System.Windows.Forms.TextBox
+	Public WithEvents _Cell_10 As System.Windows.Forms.TextBox
+	Public WithEvents _Cell_9 As System.Windows.Forms.TextBox
+	Public WithEvents _Cell_8 As System.Windows.Forms.TextBox
+	Public WithEvents _Cell_7 As System.Windows.Forms.TextBox
+	Public WithEvents _Cell_6 As System.Windows.Forms.TextBox
+	Public WithEvents _Cell_5 As System.Windows.Forms.TextBox
+	Public WithEvents _Cell_4 As System.Windows.Forms.TextBox
+	Public WithEvents _Cell_3 As System.Windows.Forms.TextBox
+	Public WithEvents _Cell_2 As System.Windows.Forms.TextBox
+	Public WithEvents _Cell_1 As System.Windows.Forms.TextBox
+	Public WithEvents _Cell_0 As System.Windows.Forms.TextBox
+	Public WithEvents BufferWindow As System.Windows.Forms.GroupBox
+	Public WithEvents ProgressBar1 As System.Windows.Forms.ProgressBar
+	Public WithEvents StatusBar1 As System.Windows.Forms.StatusStrip
+	Public WithEvents Label5 As System.Windows.Forms.Label
+	Public WithEvents Label4 As System.Windows.Forms.Label
+	Public WithEvents Label3 As System.Windows.Forms.Label
+	Public WithEvents Address As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+	Public WithEvents Cell As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+	Public WithEvents ExeMode As Microsoft.VisualBasic.Compatibility.VB6.RadioButtonArray
+	Public WithEvents HexText As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+	Public WithEvents RangeOption As Microsoft.VisualBasic.Compatibility.VB6.RadioButtonArray
+#End Region 
+End Class
