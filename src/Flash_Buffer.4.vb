@@ -333,4 +333,31 @@ hell2:
                 VScroll1_Change(eventArgs.NewValue)
         End Select
     End Sub
+
+    ''' <summary>
+    ''' Shows the range in BufferStart and BufferEnd and 32 rows of 16 bytes from DisplayStart:
+    ''' the row's address, a cell a byte and the bytes as text, with "." for one that can't be
+    ''' shown. Scrolling stops at the last row of the chip's memory.
+    ''' </summary>
+    Private Sub RefreshDisplay()
+        Dim Row, Column As Integer
+        Dim Value As Byte
+        Dim Temp, Text As String
+        Refreshing = True
+        BufferStart.Text = "&H" & Microsoft.VisualBasic.Right("0000000" & Hex(start.MinAdd), 8)
+        BufferEnd.Text = "&H" & Microsoft.VisualBasic.Right("0000000" & Hex(start.MaxAdd), 8)
+        VScroll1.Maximum = Math.Max(start.MaxSize \ 16 - 1, 0)
+        For Row = 0 To 31
+            Temp = Microsoft.VisualBasic.Right("0000000" & Hex(DisplayStart + Row * 16), 8)
+            Address(Row).Text = "&H" & Microsoft.VisualBasic.Left(Temp, 4) & " " & Microsoft.VisualBasic.Right(Temp, 4)
+            Text = ""
+            For Column = 0 To 15
+                Value = start.Buffer(DisplayStart + Row * 16 + Column)
+                Cell(Row * 16 + Column).Text = Microsoft.VisualBasic.Right("0" & Hex(Value), 2)
+                If Value >= 32 And Value < 127 Then Text = Text & Chr(Value) Else Text = Text & "."
+            Next Column
+            HexText(Row).Text = Text
+        Next Row
+        Refreshing = False
+    End Sub
 End Class

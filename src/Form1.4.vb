@@ -343,7 +343,7 @@ CommFailure:
 		SaveSetting("LPC210x_ISP", "Com_Settings", "Speed", CStr(VB6.GetItemString(Comm_Speed, Comm_Speed.SelectedIndex)))
 	End Sub
 
-	Private Sub Exec_Mode_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub Exec_Mode_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Exec_Mode.SelectedIndexChanged
 		SaveSetting("LPC2100x_ISP", "Com_Settings", "Exec_Mode", CStr(VB6.GetItemString(Exec_Mode, Exec_Mode.SelectedIndex)))
 	End Sub
 
@@ -520,6 +520,22 @@ ExitValidate:
 		End If
 	End Function
 
+	''' <summary>
+	''' Runs the code at Address with "G", in ARM mode ("A") when ARMMode is True, else in Thumb
+	''' mode ("T").
+	''' </summary>
+	Public Function GoFrom(ByRef Address As Integer, ByRef ARMMode As Boolean, ByRef Status As StatusStrip) As Boolean
+		Dim OK As Boolean = CommOpen()
+		If OK Then OK = CommOut("G " & Trim(Str(Address)) & IIf(ARMMode, " A", " T") & vbCrLf)
+		If OK Then OK = ReadCrLf()
+		GoFrom = OK And ReadSTR = "0" & vbCrLf
+		If GoFrom Then
+			Status.Text = "Running from Device Memory"
+		Else
+			Status.Text = "Running from Device Memory Failed"
+		End If
+	End Function
+
 	Private Function Serial_Init() As Boolean
 		On Error GoTo SyncError
 		Dim RetVal As Short
@@ -587,6 +603,100 @@ InitialError:
 		RetVal = MsgBox("Cannot open COM port!", MsgBoxStyle.Critical, "Ethernet Flash Utility - Hardware Problem")
 		If SerialPort1.IsOpen Then SerialPort1.Close()
 		Serial_Init = False
+	End Function
+#End Region
+
+	' THIS IS FOR NETWORK INTERFACE
+#Region "Network"
+	' What the network link has received and ReadCrLf has not read yet. The receive callback runs
+	' on another thread, so both sides lock it.
+	Dim NetworkInput As New System.Text.StringBuilder
+
+	''' <summary>
+	''' Checks the four network fields and says which one is wrong, then opens UDP on Src Port
+	''' towards IP Address and Dst Port. Each answer arrives through Callback.
+	''' </summary>
+	Private Function Network_Init() As Boolean
+		Dim RetVal As Short
+		NetworkClose()
+		If Not CheckMAC() Then
+			RetVal = MsgBox("Please enter a valid MAC address!", MsgBoxStyle.Critical, "Ethernet Flash Utility - ERROR MESSAGE")
+		ElseIf Not CheckIP() Then
+			RetVal = MsgBox("Please enter a valid IP address!", MsgBoxStyle.Critical, "Ethernet Flash Utility - ERROR MESSAGE")
+		ElseIf Not CheckPortDest() Then
+			RetVal = MsgBox("Please enter a valid destination port!", MsgBoxStyle.Critical, "Ethernet Flash Utility - ERROR MESSAGE")
+		ElseIf Not CheckPortSource() Then
+			RetVal = MsgBox("Please enter a valid source port!", MsgBoxStyle.Critical, "Ethernet Flash Utility - ERROR MESSAGE")
+		Else
+			On Error GoTo InitialError
+			UDP = New System.Net.Sockets.UdpClient(CInt(Port_Source.Text))
+			UDP.Connect(IP_Address.Text, CInt(Port_Address.Text))
+			Callback = New System.AsyncCallback(AddressOf NetworkReceive)
+			state = UDP
+			UDP.BeginReceive(Callback, state)
+			Network_Init_Flag = True
+		End If
+		Network_Init = Network_Init_Flag
+		Exit Function
+InitialError:
+		RetVal = MsgBox("Cannot open network port!", MsgBoxStyle.Critical, "Ethernet Flash Utility - Hardware Problem")
+		NetworkClose()
+		Network_Init = False
+	End Function
+
+	' Each datagram is added to NetworkInput and the next one is awaited on the same socket; a
+	' closed socket ends the chain.
+	Private Sub NetworkReceive(ByVal Result As System.IAsyncResult)
+		Dim Link As System.Net.Sockets.UdpClient = Result.AsyncState
+		Try
+			Dim Data() As Byte = Link.EndReceive(Result, Target)
+			SyncLock NetworkInput
+				NetworkInput.Append(System.Text.Encoding.ASCII.GetString(Data))
+			End SyncLock
+			Link.BeginReceive(Callback, Link)
+		Catch ex As Exception
+		End Try
+	End Sub
+
+	' Data send via Network, one line a datagram; the board does not echo it
+	Private Function NetworkOut(ByRef SendString As String) As Boolean
+		On Error GoTo SendError
+		Dim Data() As Byte = System.Text.Encoding.ASCII.GetBytes(SendString)
+		NetworkOut = (UDP.Send(Data, Data.Length) = Data.Length)
+		If Logging.CheckState = System.Windows.Forms.CheckState.Checked Then
+			DeWin.Text = Microsoft.VisualBasic.Right(DeWin.Text & SendString, 16383)
+			DeWin.SelectionStart = Len(DeWin.Text)
+		End If
+		Exit Function
+SendError:
+		NetworkOut = False
+	End Function
+
+	Private Sub NetworkClose()
+		If Not UDP Is Nothing Then UDP.Close()
+		UDP = Nothing
+		Network_Init_Flag = False
+		SyncLock NetworkInput
+			NetworkInput.Length = 0
+		End SyncLock
+	End Sub
+
+	''' <summary>
+	''' ReadCrLf's next input: one character from the serial port or from what the network link
+	''' has received, or "" when nothing waits, so that two answers never merge into one ReadSTR.
+	''' </summary>
+	Private Function GetNextInput() As String
+		GetNextInput = ""
+		If Serial.Checked Then
+			If SerialPort1.IsOpen AndAlso SerialPort1.BytesToRead > 0 Then GetNextInput = Convert.ToChar(SerialPort1.ReadChar())
+		Else
+			SyncLock NetworkInput
+				If NetworkInput.Length > 0 Then
+					GetNextInput = NetworkInput.Chars(0)
+					NetworkInput.Remove(0, 1)
+				End If
+			End SyncLock
+		End If
 	End Function
 #End Region
 

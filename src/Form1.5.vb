@@ -250,6 +250,86 @@ LoadError:
 	End Function
 	
 	''' <summary>
+	''' Writes MinAddress to MaxAddress of tBuffer (indexed by address minus MemStart) as Intel HEX
+	''' that LoadHex reads back: data records of up to 16 bytes, an extended linear address record
+	''' wherever the upper 16 address bits change, and the end record.
+	''' </summary>
+	Private Function SaveHex(ByRef FileName As String, ByRef tBuffer() As Byte, ByRef MinAddress As Integer, ByRef MaxAddress As Integer, ByRef MemStart As Integer, ByRef Status As System.Windows.Forms.StatusStrip) As Boolean
+		Dim Address, Upper, Count, i As Integer
+		Dim Record As String
+		Dim Answer As Short
+		
+		On Error GoTo SaveError
+		FileOpen(1, FileName, OpenMode.Output)
+		Upper = 0
+		Address = MinAddress
+		Do While Address <= MaxAddress
+			If (Address >> 16 And &HFFFF) <> Upper Then
+				Upper = Address >> 16 And &HFFFF
+				PrintLine(1, HexRecord("02000004" & Strings.Right("000" & Hex(Upper), 4)))
+			End If
+			' A record stays inside its 64 KB page.
+			Count = Math.Min(Math.Min(16, MaxAddress - Address + 1), &H10000 - (Address And &HFFFF))
+			Record = Strings.Right("0" & Hex(Count), 2) & Strings.Right("000" & Hex(Address And &HFFFF), 4) & "00"
+			For i = 0 To Count - 1
+				Record = Record & Strings.Right("0" & Hex(tBuffer(Address - MemStart + i)), 2)
+			Next i
+			PrintLine(1, HexRecord(Record))
+			Address = Address + Count
+		Loop
+		PrintLine(1, ":00000001FF")
+		FileClose(1)
+		Status.Text = "HEX File Saving Succeeded"
+		SaveHex = True
+		Exit Function
+		
+SaveError:
+		FileClose(1)
+		Status.Text = "HEX File Saving Failed"
+		Answer = MsgBox("Cannot save HEX file!", MsgBoxStyle.Critical + MsgBoxStyle.OKOnly, "Ethernet Flash Utility - ERROR MESSAGE")
+		SaveHex = False
+	End Function
+	
+	' ":" and the record's hex digits, then the checksum that makes all its bytes sum to 0 mod 256.
+	Private Function HexRecord(ByVal Record As String) As String
+		Dim Sum, i As Integer
+		For i = 1 To Len(Record) - 1 Step 2
+			Sum = Sum + CInt("&H" & Mid(Record, i, 2))
+		Next i
+		HexRecord = ":" & Record & Strings.Right("0" & Hex((256 - Sum Mod 256) Mod 256), 2)
+	End Function
+	
+	Public Function SaveFlashBuffer(ByRef FileName As String, ByRef Status As System.Windows.Forms.StatusStrip) As Boolean
+		SaveFlashBuffer = SaveHex(FileName, start.Buffer, start.MinAdd, start.MaxAdd, 0, Status)
+	End Function
+	
+	Public Function SaveRAMBuffer(ByRef FileName As String, ByRef Status As System.Windows.Forms.StatusStrip) As Boolean
+		SaveRAMBuffer = SaveHex(FileName, start.RAMBuffer, start.MinRAMAdd, start.MaxRAMAdd, &H40000000, Status)
+	End Function
+	
+	''' <summary>
+	''' Sets FromAdd to ToAdd of tBuffer (indexed by address minus MemStart) to Value and marks
+	''' those bytes changed.
+	''' </summary>
+	Private Function FillBuffer(ByRef Value As Byte, ByRef FromAdd As Integer, ByRef ToAdd As Integer, ByRef tBuffer() As Byte, ByRef tBufferChange() As Boolean, ByRef MemStart As Integer, ByRef Status As System.Windows.Forms.StatusStrip) As Boolean
+		Dim i As Integer
+		For i = FromAdd - MemStart To ToAdd - MemStart
+			tBuffer(i) = Value
+			tBufferChange(i) = True
+		Next i
+		Status.Text = "Buffer Fill Succeeded"
+		FillBuffer = True
+	End Function
+	
+	Public Function FillFlashBuffer(ByRef Value As Byte, ByRef FromAdd As Integer, ByRef ToAdd As Integer, ByRef Status As System.Windows.Forms.StatusStrip) As Boolean
+		FillFlashBuffer = FillBuffer(Value, FromAdd, ToAdd, start.Buffer, start.BufferChange, 0, Status)
+	End Function
+	
+	Public Function FillRAMBuffer(ByRef Value As Byte, ByRef FromAdd As Integer, ByRef ToAdd As Integer, ByRef Status As System.Windows.Forms.StatusStrip) As Boolean
+		FillRAMBuffer = FillBuffer(Value, FromAdd, ToAdd, start.RAMBuffer, start.RAMBufferChange, &H40000000, Status)
+	End Function
+	
+	''' <summary>
 	''' Each 3 input bytes become 4 characters of 6 bits plus 32, and a zero 6-bit value is written
 	''' as 96 instead of a space.
 	''' </summary>

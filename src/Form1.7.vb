@@ -13,7 +13,7 @@ Partial Friend Class Form1
     ''' Puts the form in serial mode. The network connection is closed before the network controls
     ''' are disabled.
     ''' </summary>
-    Private Sub Serial_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Serial_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Serial.CheckedChanged
 
         NetworkClose()
 
@@ -49,7 +49,7 @@ Partial Friend Class Form1
     ''' Puts the form in network mode. The serial port is closed first so it is not left open while
     ''' its settings are locked.
     ''' </summary>
-    Private Sub Network_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Network_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Network.CheckedChanged
 
         If SerialPort1.IsOpen Then SerialPort1.Close()
 
@@ -79,7 +79,7 @@ Partial Friend Class Form1
     ''' Sends one test line and reads the reply with the whole form disabled, so no other control
     ''' can be used until the exchange ends.
     ''' </summary>
-    Private Sub InitNetworkTest_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub InitNetworkTest_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InitNetworkTest.Click
         Dim strtoprint As String
 
         strtoprint = "This is just a test string" & vbCrLf
@@ -111,11 +111,18 @@ Partial Friend Class Form1
     ''' This fires on every keystroke. The value is saved only once CheckMAC accepts it, so a
     ''' half-typed address never replaces the stored one.
     ''' </summary>
-    Private Sub MAC_ADDRESS_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MAC_ADDRESS_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MAC_ADDRESS.TextChanged
 
         If CheckMAC() = True Then SaveSetting("LPC210x_ISP", "Com_Settings", "MAC_ADDRESS", MAC_ADDRESS.Text)
 
     End Sub
+
+    ''' <summary>
+    ''' True for six two-digit hex numbers split by ":" or "-", e.g. 00:1A:2B:3C:4D:5E.
+    ''' </summary>
+    Private Function CheckMAC() As Boolean
+        CheckMAC = System.Text.RegularExpressions.Regex.IsMatch(MAC_ADDRESS.Text, "^[0-9A-Fa-f]{2}([:-][0-9A-Fa-f]{2}){5}$")
+    End Function
 
 
 #End Region
@@ -125,11 +132,22 @@ Partial Friend Class Form1
     ''' <summary>
     ''' Saved in the same LPC210x_ISP/Com_Settings section, and only when CheckIP accepts the text.
     ''' </summary>
-    Private Sub IP_Address_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub IP_Address_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IP_Address.TextChanged
 
         If CheckIP() = True Then SaveSetting("LPC210x_ISP", "Com_Settings", "IP_ADDRESS", IP_Address.Text)
 
     End Sub
+
+    ''' <summary>
+    ''' True for four dotted decimal numbers from 0 to 255, e.g. 127.0.0.1.
+    ''' </summary>
+    Private Function CheckIP() As Boolean
+        Dim Part As String
+        CheckIP = (UBound(Split(IP_Address.Text, ".")) = 3)
+        For Each Part In Split(IP_Address.Text, ".")
+            If Not (Part Like "#" Or Part Like "##" Or Part Like "###") OrElse CInt(Part) > 255 Then CheckIP = False
+        Next Part
+    End Function
 
 
 #End Region
@@ -139,7 +157,7 @@ Partial Friend Class Form1
     ''' <summary>
     ''' Both port fields follow the same rule: only text that passes its check is stored.
     ''' </summary>
-    Private Sub Port_Address_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Port_Address_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Port_Address.TextChanged
 
         If CheckPortDest() = True Then
             SaveSetting("LPC210x_ISP", "Com_Settings", "Port_Dest", Port_Address.Text)
@@ -148,11 +166,24 @@ Partial Friend Class Form1
 
     End Sub
 
-    Private Sub Port_Source_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Port_Source_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Port_Source.TextChanged
 
         If CheckPortSource() = True Then SaveSetting("LPC210x_ISP", "Com_Settings", "Port_Source", Port_Source.Text)
 
     End Sub
+
+    ''' <summary>
+    ''' A port is a whole number from 1 to 65535.
+    ''' </summary>
+    Private Function CheckPortDest() As Boolean
+        Dim Port As Integer
+        CheckPortDest = Integer.TryParse(Trim(Port_Address.Text), Port) AndAlso Port >= 1 AndAlso Port <= 65535
+    End Function
+
+    Private Function CheckPortSource() As Boolean
+        Dim Port As Integer
+        CheckPortSource = Integer.TryParse(Trim(Port_Source.Text), Port) AndAlso Port >= 1 AndAlso Port <= 65535
+    End Function
 
 
 #End Region
@@ -169,6 +200,94 @@ Partial Friend Class Form1
             Me.Height = 355
         End If
 
+    End Sub
+
+    ''' <summary>
+    ''' Restores every saved setting under the key and name it is saved with, and lays each part
+    ''' given on the command line over it. The port goes before the speed, because a new
+    ''' SerialPort drops the speed, and the sectors before the device, whose limits cap them.
+    ''' </summary>
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        SelectItem(Com_Number, GetSetting("LPC210x_ISP", "Com_Settings", "Port", VB6.GetItemString(Com_Number, 0)))
+        SelectItem(Comm_Speed, GetSetting("LPC210x_ISP", "Com_Settings", "Speed", VB6.GetItemString(Comm_Speed, 0)))
+        If CmdOptions.ArgDefined(0) Then SelectItem(Comm_Speed, CmdOptions.ArgText(0))
+        TimeOutTime.Text = GetSetting("LPC210x_ISP", "Com_Settings", "TimeOut", TimeOutTime.Text)
+        XTAL_Freq.Text = GetSetting("LPC210x_ISP", "Com_Settings", "XTAL_Freq", XTAL_Freq.Text)
+        If CmdOptions.ArgDefined(4) Then XTAL_Freq.Text = CmdOptions.ArgText(4)
+        DTR_RTS_Box.CheckState = CInt(GetSetting("LPC210x_ISP", "Com_Settings", "DTR_RTS", CStr(DTR_RTS_Box.CheckState)))
+        MAC_ADDRESS.Text = GetSetting("LPC210x_ISP", "Com_Settings", "MAC_ADDRESS", MAC_ADDRESS.Text)
+        IP_Address.Text = GetSetting("LPC210x_ISP", "Com_Settings", "IP_ADDRESS", IP_Address.Text)
+        Port_Address.Text = GetSetting("LPC210x_ISP", "Com_Settings", "Port_Dest", Port_Address.Text)
+        Port_Source.Text = GetSetting("LPC210x_ISP", "Com_Settings", "Port_Source", Port_Source.Text)
+        SelectItem(Exec_Mode, GetSetting("LPC2100x_ISP", "Com_Settings", "Exec_Mode", VB6.GetItemString(Exec_Mode, 0)))
+        StartSector.Text = GetSetting("LPC210x_ISP", "Erase_Options", "StartSector", StartSector.Text)
+        EndSector.Text = GetSetting("LPC210x_ISP", "Erase_Options", "EndSector", EndSector.Text)
+        DeviceSectorOption(CShort(GetSetting("LPC210x_ISP", "Erase_Options", "SectorsOnly", "0"))).Checked = True
+        SelectItem(Device, GetSetting("LPC210x_ISP", "Device_Settings", "Device_Name", VB6.GetItemString(Device, 0)))
+        If CmdOptions.ArgDefined(8) Then Device.SelectedIndex = CInt(CmdOptions.ArgText(8))
+        Hex_File_Name.Text = GetSetting("LPC210x_ISP", "Flash_Options", "Hex_File_Name", Hex_File_Name.Text)
+        If CmdOptions.ArgDefined(9) Then Hex_File_Name.Text = CmdOptions.ArgText(9)
+        Auto_Exec.CheckState = CInt(GetSetting("LPC210x_ISP", "Flash_Options", "Auto_Exec", CStr(Auto_Exec.CheckState)))
+        Serial.Checked = True
+    End Sub
+
+    ' Chooses the list item with this text; text that is in no item leaves the choice as it is.
+    Private Sub SelectItem(ByVal List As ComboBox, ByVal Text As String)
+        If List.Items.IndexOf(Text) >= 0 Then List.SelectedIndex = List.Items.IndexOf(Text)
+    End Sub
+
+    ' In AutoMode the upload starts as soon as the window is up.
+    Private Sub Form1_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Shown
+        If AutoMode Then Upload_Button_Click(Upload_Button, New System.EventArgs())
+    End Sub
+
+    Private Sub Form1_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        CommClose()
+    End Sub
+
+    Private Sub Hex_File_Name_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Hex_File_Name.TextChanged
+        SaveSetting("LPC210x_ISP", "Flash_Options", "Hex_File_Name", Hex_File_Name.Text)
+    End Sub
+
+    Private Sub Auto_Exec_CheckStateChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Auto_Exec.CheckStateChanged
+        SaveSetting("LPC210x_ISP", "Flash_Options", "Auto_Exec", CStr(Auto_Exec.CheckState))
+    End Sub
+
+    ''' <summary>
+    ''' In serial mode, as in Serial_CheckedChanged, auto execution and reset are offered only when
+    ''' DTR/RTS line control is checked.
+    ''' </summary>
+    Private Sub DTR_RTS_Box_CheckStateChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DTR_RTS_Box.CheckStateChanged
+        SaveSetting("LPC210x_ISP", "Com_Settings", "DTR_RTS", CStr(DTR_RTS_Box.CheckState))
+        If Serial.Checked Then
+            Auto_Exec.Enabled = (DTR_RTS_Box.CheckState = CheckState.Checked)
+            Reset_Button.Enabled = Auto_Exec.Enabled
+        End If
+    End Sub
+
+    Private Sub Browse_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Browse_Button.Click
+        CommonDialog1Open.Filter = "Hex Files (*.hex)|*.hex|All Files (*.*)|*.*"
+        CommonDialog1Open.FilterIndex = 1
+        If CommonDialog1Open.ShowDialog() = DialogResult.OK Then Hex_File_Name.Text = CommonDialog1Open.FileName
+    End Sub
+
+    ' The buffer windows disable the main window until their FormClosed enables it again.
+    Private Sub FlashBufferMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FlashBufferMenu.Click
+        Me.Enabled = False
+        Flash_Buffer.Show()
+    End Sub
+
+    Private Sub RAMBufferMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RAMBufferMenu.Click
+        Me.Enabled = False
+        RAM_Buffer.Show()
+    End Sub
+
+    Private Sub AboutMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutMenu.Click
+        OBSARIASplash.ShowDialog()
+    End Sub
+
+    Private Sub ExitMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitMenu.Click
+        Me.Close()
     End Sub
 
 End Class

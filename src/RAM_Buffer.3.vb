@@ -297,9 +297,9 @@ CancelChange:
             If RangeOption.Item(0).Checked Then
                 ' The current range is saved so that choosing the custom option again restores it.
                 SaveMaxAdd = MaxRAMAdd
-                MaxRAMAdd = RAMSize - 1
+                MaxRAMAdd = &H40000000 + RAMSize - 1
                 SaveMinAdd = MinRAMAdd
-                MinRAMAdd = 0
+                MinRAMAdd = &H40000000
             End If
 
             RefreshDisplay()
@@ -456,5 +456,32 @@ DoSave:
                 VScroll1_Change(eventArgs.NewValue)
             Case Else
         End Select
+    End Sub
+
+    ''' <summary>
+    ''' Shows the range in BufferStart and BufferEnd and 32 rows of 16 bytes from DisplayStart:
+    ''' the row's address, a cell a byte and the bytes as text, with "." for one that can't be
+    ''' shown. Scrolling stops at the last row of the chip's memory.
+    ''' </summary>
+    Private Sub RefreshDisplay()
+        Dim Row, Column As Integer
+        Dim Value As Byte
+        Dim Temp, Text As String
+        Refreshing = True
+        BufferStart.Text = "&H" & Microsoft.VisualBasic.Right("0000000" & Hex(MinRAMAdd), 8)
+        BufferEnd.Text = "&H" & Microsoft.VisualBasic.Right("0000000" & Hex(MaxRAMAdd), 8)
+        VScroll1.Maximum = Math.Max(RAMSize \ 16 - 1, 0)
+        For Row = 0 To 31
+            Temp = Microsoft.VisualBasic.Right("0000000" & Hex(DisplayStart + Row * 16), 8)
+            Address(Row).Text = "&H" & Microsoft.VisualBasic.Left(Temp, 4) & " " & Microsoft.VisualBasic.Right(Temp, 4)
+            Text = ""
+            For Column = 0 To 15
+                Value = RAMBuffer(DisplayStart + Row * 16 + Column - &H40000000)
+                Cell(Row * 16 + Column).Text = Microsoft.VisualBasic.Right("0" & Hex(Value), 2)
+                If Value >= 32 And Value < 127 Then Text = Text & Chr(Value) Else Text = Text & "."
+            Next Column
+            HexText(Row).Text = Text
+        Next Row
+        Refreshing = False
     End Sub
 End Class

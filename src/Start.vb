@@ -50,4 +50,20 @@ Module start
     Public RAMBuffer(MaxFlash) As Byte
     Public RAMBufferChange(MaxRAM) As Boolean
 
+    ''' <summary>
+    ''' Fills CmdOptions from the positional words of the command line, in the order of the parts
+    ''' above, and runs the default instance of Form1, the one the buffer windows call.
+    ''' </summary>
+    Public Sub Main(ByVal Words() As String)
+        Dim Parts() As Short = {0, 4, 8, 9, 10}
+        Dim i As Integer
+        CmdOptions.Initialize()
+        For i = 0 To Math.Min(Words.Length, Parts.Length) - 1
+            CmdOptions.ArgText(Parts(i)) = Words(i)
+            CmdOptions.ArgDefined(Parts(i)) = True
+        Next i
+        AutoMode = CmdOptions.ArgDefined(10)
+        Application.Run(Form1)
+    End Sub
+
 End Module
