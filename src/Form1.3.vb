@@ -424,7 +424,9 @@ ErrorCommDisconnect:
                         If DataSuccess = True Then DataSuccess = ReadCrLf()
                         If DataSuccess And ReadSTR = "RESEND" & vbCrLf And ResendCount < 5 Then
                             ResendCount = ResendCount + 1
-                            Counter = LastUUCount
+                            ' Next Counter steps onto LastUUCount, so the block is sent again from its first line.
+                            Counter = LastUUCount - 45
+                            UUCount = 0
                             Status.Text = "Resending Corrupted Data"
                         Else
                             ResendCount = 0
@@ -503,7 +505,9 @@ ErrorCommDisconnect:
                         If DataSuccess = True Then DataSuccess = ReadCrLf()
                         If DataSuccess And ReadSTR = "RESEND" & vbCrLf And ResendCount < 5 Then
                             ResendCount = ResendCount + 1
-                            Counter = LastUUCount
+                            ' Next Counter steps onto LastUUCount, so the block is sent again from its first line.
+                            Counter = LastUUCount - 45
+                            UUCount = 0
                             Status.Text = "Resending Corrupted Data"
                         Else
                             ResendCount = 0

@@ -71,7 +71,9 @@ Partial Friend Class Form1
 					If OperationOK Then OperationOK = ReadCrLf() Else Exit For
 					If OperationOK And ReadSTR = "RESEND" & vbCrLf And ResendCount < 5 Then
 						ResendCount = ResendCount + 1
-						i = ResendStart
+						' Next i steps onto ResendStart, so the block is sent again from its first line.
+						i = ResendStart - 45
+						WriteCount = 0
 						Status.Text = "Resending Corrupted Data"
 					Else
 						ResendCount = 0

@@ -26,8 +26,8 @@ Friend Module BoardLink
         Dim Window As Form1 = MainWindow()
         Window.Serial.Checked = True
         Window.Com_Number.SelectedIndex = 0
-        Window.DTR_RTS_Box.Checked = True
-        Window.Auto_Exec.Checked = False
+        Window.DTR_RTS_Box.CheckState = CheckState.Checked
+        Window.Auto_Exec.CheckState = CheckState.Unchecked
         Return Window
     End Function
 
@@ -39,7 +39,7 @@ Friend Module BoardLink
         Window.IP_Address.Text = "127.0.0.1"
         Window.Port_Address.Text = BoardPort
         Window.Port_Source.Text = "47001"
-        Window.Auto_Exec.Checked = False
+        Window.Auto_Exec.CheckState = CheckState.Unchecked
         Return Window
     End Function
 

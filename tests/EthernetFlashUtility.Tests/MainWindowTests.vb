@@ -6,6 +6,7 @@ Public Class MainWindowTests
         Dim SerialChosen As Boolean
         Dim Flash As Integer
         Ui.Run(Sub()
+                   CloseMainWindow()
                    SaveSetting("LPC210x_ISP", "Com_Settings", "Port", "COM3")
                    SaveSetting("LPC210x_ISP", "Com_Settings", "Speed", "9600")
                    SaveSetting("LPC210x_ISP", "Device_Settings", "Device_Name", "LPC2131")

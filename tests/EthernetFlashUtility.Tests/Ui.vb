@@ -92,11 +92,15 @@ Friend Module Windows
         Return Window
     End Function
 
+    ''' <summary>Closes the main window, as the user ends the program.</summary>
+    Public Sub CloseMainWindow()
+        Dim Window As Form1 = Global.Ethernet_Flash_Utility.My.MyProject.Forms.Form1
+        If Window.Visible Then Window.Close()
+    End Sub
+
     ''' <summary>Starts the program through Sub Main with these words and runs Check once its window is up.</summary>
     Public Sub StartProgram(ByVal Check As Action(Of Form1), ParamArray Words() As String)
         Dim Window As Form1 = Global.Ethernet_Flash_Utility.My.MyProject.Forms.Form1
-        If Window.Visible Then Window.Close()
-        Window = Global.Ethernet_Flash_Utility.My.MyProject.Forms.Form1
         AddHandler Window.Shown, Sub()
                                      Ui.Pump(100)
                                      Check(Window)
