@@ -328,7 +328,8 @@ CommFailure:
 		' Writing Text re-raises this event, which then finds the text unchanged. Val keeps the
 		' leading number, so "12000abc" becomes "12000".
 		XTAL_Freq.Text = Trim(Str(Val(XTAL_Freq.Text)))
-		SaveSetting("LPC210x_ISP", "Com_Settings", "XTAL_Freq", XTAL_Freq.Text)
+		' The designer's value arrives before the window exists and must not replace the saved one.
+		If IsHandleCreated Then SaveSetting("LPC210x_ISP", "Com_Settings", "XTAL_Freq", XTAL_Freq.Text)
 	End Sub
 
 	Private Sub Com_Number_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Com_Number.SelectedIndexChanged

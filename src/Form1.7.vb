@@ -173,16 +173,15 @@ Partial Friend Class Form1
     End Sub
 
     ''' <summary>
-    ''' A port is a whole number from 1 to 65535.
+    ''' A port is a number from 1 to 65535. Val reads the digits the mask lets in and stops at a
+    ''' prompt character, which Mono leaves in the text while it changes.
     ''' </summary>
     Private Function CheckPortDest() As Boolean
-        Dim Port As Integer
-        CheckPortDest = Integer.TryParse(Trim(Port_Address.Text), Port) AndAlso Port >= 1 AndAlso Port <= 65535
+        CheckPortDest = Val(Port_Address.Text) >= 1 And Val(Port_Address.Text) <= 65535
     End Function
 
     Private Function CheckPortSource() As Boolean
-        Dim Port As Integer
-        CheckPortSource = Integer.TryParse(Trim(Port_Source.Text), Port) AndAlso Port >= 1 AndAlso Port <= 65535
+        CheckPortSource = Val(Port_Source.Text) >= 1 And Val(Port_Source.Text) <= 65535
     End Function
 
 

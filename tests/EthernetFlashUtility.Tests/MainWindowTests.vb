@@ -66,3 +66,115 @@ Public Class MainWindowTests
     End Sub
 
 End Class
+
+Public Class MenuAndEventTests
+
+    <Fact>
+    Public Sub AboutShowsTheSplashUntilItIsClicked()
+        Dim Title As String = Nothing
+        Ui.Run(Sub()
+                   Dim Window As Form1 = MainWindow()
+                   Dim Clicker As New System.Windows.Forms.Timer With {.Interval = 300}
+                   AddHandler Clicker.Tick, Sub()
+                                                Clicker.Stop()
+                                                Dim Splash As OBSARIASplash = Application.OpenForms.OfType(Of OBSARIASplash)().First()
+                                                Title = Splash.ApplicationTitle.Text
+                                                Ui.Invoke(Splash, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0))
+                                            End Sub
+                   Clicker.Start()
+                   Window.AboutMenu.PerformClick()
+                   Assert.Empty(Application.OpenForms.OfType(Of OBSARIASplash)())
+               End Sub)
+        Assert.False(String.IsNullOrEmpty(Title))
+    End Sub
+
+    <Fact>
+    Public Sub ExitClosesTheWindow()
+        Ui.Run(Sub()
+                   Dim Window As Form1 = MainWindow()
+                   Window.ExitMenu.PerformClick()
+                   Assert.False(Window.Visible)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub BrowseFillsTheFileName()
+        Ui.Run(Sub()
+                   Dim Window As Form1 = MainWindow()
+                   Dim Chosen As String = IO.Path.Combine(IO.Path.GetTempPath(), "chosen.hex")
+                   IO.File.WriteAllText(Chosen, ":00000001FF")
+                   Window.CommonDialog1Open.FileName = Chosen
+                   Window.Browse_Button.PerformClick()
+                   Assert.Equal(Chosen, Window.Hex_File_Name.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SavedValuesComeBackAfterANewStart()
+        Dim Values As New List(Of String)
+        Ui.Run(Sub()
+                   Dim Window As Form1 = MainWindow()
+                   Window.Serial.Checked = True
+                   Window.Com_Number.Text = "COM2"
+                   Window.Comm_Speed.Text = "38400"
+                   Window.TimeOutTime.Text = "7"
+                   Ui.Invoke(Window, "TimeOutTime_Validating", Window.TimeOutTime, New ComponentModel.CancelEventArgs())
+                   Window.XTAL_Freq.Text = "12000"
+                   Window.DTR_RTS_Box.CheckState = CheckState.Unchecked
+                   Window.MAC_ADDRESS.Text = "02:00:00:00:00:01"
+                   Window.IP_Address.Text = "127.0.0.2"
+                   Window.Port_Address.Text = "5000"
+                   Window.Port_Source.Text = "5001"
+                   Window.Exec_Mode.Text = "T"
+                   Window.Device.Text = "LPC2138"
+                   Window._DeviceSectorOption_1.Checked = True
+                   Window.StartSector.Text = "3"
+                   Ui.Invoke(Window, "StartSector_Validating", Window.StartSector, New ComponentModel.CancelEventArgs())
+                   Window.Hex_File_Name.Text = "saved.hex"
+                   Window.Auto_Exec.CheckState = CheckState.Checked
+                   CloseMainWindow()
+                   StartProgram(Sub(Started)
+                                    Values.AddRange({Started.Com_Number.Text, Started.Comm_Speed.Text, Started.TimeOutTime.Text, Started.XTAL_Freq.Text,
+                                                     CStr(Started.DTR_RTS_Box.CheckState), Started.MAC_ADDRESS.Text, Started.IP_Address.Text, Started.Port_Address.Text,
+                                                     Started.Port_Source.Text, Started.Exec_Mode.Text, Started.Device.Text, CStr(Started._DeviceSectorOption_1.Checked),
+                                                     Started.StartSector.Text, Started.Hex_File_Name.Text, CStr(Started.Auto_Exec.CheckState)})
+                                End Sub)
+               End Sub)
+        Assert.Equal({"COM2", "38400", "7", "12000", "0", "02:00:00:00:00:01", "127.0.0.2", "5000", "5001", "T", "LPC2138", "True", "3", "saved.hex", "1"}, Values)
+    End Sub
+
+    <Fact>
+    Public Sub DtrRtsOffersResetAndExecutionOnSerialOnly()
+        Ui.Run(Sub()
+                   Dim Window As Form1 = MainWindow()
+                   Window.Serial.Checked = True
+                   Window.DTR_RTS_Box.CheckState = CheckState.Unchecked
+                   Assert.False(Window.Auto_Exec.Enabled Or Window.Reset_Button.Enabled)
+                   Window.DTR_RTS_Box.CheckState = CheckState.Checked
+                   Assert.True(Window.Auto_Exec.Enabled And Window.Reset_Button.Enabled)
+                   Window.Network.Checked = True
+                   Window.DTR_RTS_Box.CheckState = CheckState.Unchecked
+                   Assert.True(Window.Auto_Exec.Enabled)
+                   Window.Serial.Checked = True
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CommandLineSetsTheFieldsAndUploadsInAutoMode()
+        Dim Values As New List(Of String)
+        Ui.Run(Sub()
+                   Dim File As String = HexFile(Code())
+                   CloseMainWindow()
+                   SaveSetting("LPC210x_ISP", "Com_Settings", "Port", "COM1")
+                   SaveSetting("LPC210x_ISP", "Com_Settings", "DTR_RTS", "1")
+                   StartProgram(Sub(Started) Values.AddRange({Started.Comm_Speed.Text, Started.XTAL_Freq.Text, Started.Device.Text, Started.Hex_File_Name.Text,
+                                                                CStr(start.AutoMode), Started.StatusBarLabel.Text}),
+                                "19200", "12000", "21", File, "auto")
+                   start.CmdOptions.Initialize()
+                   start.AutoMode = False
+                   Values.Add(File)
+               End Sub)
+        Assert.Equal({"19200", "12000", "LPC2148", Values(6), "True", "File Upload Successfully Completed"}, Values.Take(6))
+    End Sub
+
+End Class

@@ -12,6 +12,8 @@ Public Module Ui
     Private Closer As System.Windows.Forms.Timer
 
     Sub New()
+        ' The program's settings go to a home of the tests' own, not to the user's.
+        Environment.SetEnvironmentVariable("HOME", IO.Path.Combine(IO.Path.GetTempPath(), "home-" & Process.GetCurrentProcess().Id))
         Dim Owner As New Thread(Sub()
                                     Closer = New System.Windows.Forms.Timer With {.Interval = 50}
                                     AddHandler Closer.Tick, AddressOf CloseDialogs
