@@ -43,13 +43,15 @@ Friend Module BoardLink
         Return Window
     End Function
 
-    ''' <summary>Writes Data from address 0 as an Intel HEX file and gives its name.</summary>
-    Public Function HexFile(ByVal Data() As Byte) As String
+    ''' <summary>Writes Data from address Base (within one 64 KB page) as an Intel HEX file and gives its name.</summary>
+    Public Function HexFile(ByVal Data() As Byte, Optional ByVal Base As Integer = 0) As String
         Dim Name As String = Path.GetFullPath("test.hex")
         Dim Lines As New List(Of String)
+        If Base <> 0 Then Lines.Add(":02000004" & (Base >> 16).ToString("X4") & ((256 - 6 - (Base >> 24 And &HFF) - (Base >> 16 And &HFF)) And &HFF).ToString("X2"))
         For Address As Integer = 0 To Data.Length - 1 Step 16
             Dim Count As Integer = Math.Min(16, Data.Length - Address)
-            Dim Record As New List(Of Byte) From {CByte(Count), CByte(Address >> 8), CByte(Address And &HFF), 0}
+            Dim Where As Integer = (Base And &HFFFF) + Address
+            Dim Record As New List(Of Byte) From {CByte(Count), CByte(Where >> 8), CByte(Where And &HFF), 0}
             Record.AddRange(Data.Skip(Address).Take(Count))
             Record.Add(CByte((256 - Record.Sum(Function(B) CInt(B)) Mod 256) Mod 256))
             Lines.Add(":" & String.Concat(Record.Select(Function(B) B.ToString("X2"))))

@@ -12,8 +12,6 @@ Public Module Ui
     Private Closer As System.Windows.Forms.Timer
 
     Sub New()
-        ' The program's settings go to a home of the tests' own, not to the user's.
-        Environment.SetEnvironmentVariable("HOME", IO.Path.Combine(IO.Path.GetTempPath(), "home-" & Process.GetCurrentProcess().Id))
         Dim Owner As New Thread(Sub()
                                     Closer = New System.Windows.Forms.Timer With {.Interval = 50}
                                     AddHandler Closer.Tick, AddressOf CloseDialogs
@@ -39,6 +37,10 @@ Public Module Ui
                          Failure = ex
                      End Try
                      Closer.Stop()
+                     ' Mono's drawing library is not thread-safe: the windows' dropped fonts and
+                     ' brushes are finalized here, while this thread draws nothing.
+                     GC.Collect()
+                     GC.WaitForPendingFinalizers()
                      Done.Set()
                  End Sub)
         Done.Wait()
@@ -63,7 +65,7 @@ Public Module Ui
                 Open.Close()
             ElseIf Open.Modal Then
                 For Each Button As Button In Descendants(Open).OfType(Of Button)()
-                    If Button.Text.Replace("&", "") = "Open" Then Button.PerformClick()
+                    If Button.Text.Replace("&", "") = "Open" Or Button.Text.Replace("&", "") = "Save" Then Button.PerformClick()
                 Next
             End If
         Next
@@ -92,6 +94,18 @@ Friend Module Windows
         If Not Window.Visible Then Window.Show()
         Ui.Pump(100)
         Return Window
+    End Function
+
+    Public Function FlashWindow() As Flash_Buffer
+        MainWindow().FlashBufferMenu.PerformClick()
+        Ui.Pump(100)
+        Return Global.Ethernet_Flash_Utility.My.MyProject.Forms.Flash_Buffer
+    End Function
+
+    Public Function RamWindow() As RAM_Buffer
+        MainWindow().RAMBufferMenu.PerformClick()
+        Ui.Pump(100)
+        Return Global.Ethernet_Flash_Utility.My.MyProject.Forms.RAM_Buffer
     End Function
 
     ''' <summary>Closes the main window, as the user ends the program.</summary>

@@ -1,0 +1,228 @@
+Imports System.ComponentModel
+
+Public Class BufferWindowTests
+
+    Private Shared Sub Choose(ByVal Dialog As FileDialog, ByVal Name As String)
+        Dialog.FileName = Name
+    End Sub
+
+    <Fact>
+    Public Sub FlashWindowOpensFromItsMenuAndShowsALoadedFile()
+        Ui.Run(Sub()
+                   OnSerial().Device.Text = "LPC2148"
+                   Dim Window As Flash_Buffer = FlashWindow()
+                   Assert.True(Window.Visible)
+                   Assert.False(MainWindow().Enabled)
+                   Choose(Window.CommonDialog1Open, HexFile(Code()))
+                   Window.LoadButton.PerformClick()
+                   Assert.Equal("&H0000 0010", Window.Address(1).Text)
+                   Assert.Equal("11", Window.Cell(17).Text)
+                   Assert.Equal("&H0000003F", Window.BufferEnd.Text)
+                   Assert.Equal("...............", Window.HexText(0).Text.Substring(1))
+                   Assert.Equal(" !""#$%&'()*+,-./", Window.HexText(2).Text)
+                   Window.VScroll1.Value = Window.VScroll1.Maximum - Window.VScroll1.LargeChange + 1
+                   Ui.Invoke(Window, "VScroll1_Change", Window.VScroll1.Value)
+                   Assert.Equal("&H0007 CFF0", Window.Address(31).Text)
+                   Window.Close()
+                   Assert.True(MainWindow().Enabled)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RamWindowOpensFromItsMenuAndShowsALoadedFile()
+        Ui.Run(Sub()
+                   OnSerial().Device.Text = "LPC2148"
+                   Dim Window As RAM_Buffer = RamWindow()
+                   Assert.False(MainWindow().Enabled)
+                   Choose(Window.CommonDialog1Open, HexFile(Code(), &H40000200))
+                   Window.LoadButton.PerformClick()
+                   Assert.Equal("&H40000200", Window.BufferStart.Text)
+                   Ui.Invoke(Window, "VScroll1_Change", &H20)
+                   Assert.Equal("&H4000 0200", Window.Address(0).Text)
+                   Assert.Equal("01", Window.Cell(1).Text)
+                   Window._RangeOption_0.Checked = True
+                   Window.LoadButton.PerformClick()
+                   Assert.Equal("&H40000000", Window.BufferStart.Text)
+                   Assert.Equal("&H40007FFF", Window.BufferEnd.Text)
+                   Window.Close()
+                   Assert.True(MainWindow().Enabled)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EditingACellChangesTheBufferAndABadValueIsRestored()
+        Ui.Run(Sub()
+                   Dim Window As Flash_Buffer = FlashWindow()
+                   start.Buffer(5) = 0
+                   Window.Cell(5).Text = "ab"
+                   Ui.Invoke(Window, "Cell_Validating", Window.Cell(5), New CancelEventArgs())
+                   Assert.Equal(&HAB, start.Buffer(5))
+                   Assert.True(start.BufferChange(5))
+                   Window.Cell(5).Text = "1G"
+                   Ui.Invoke(Window, "Cell_Validating", Window.Cell(5), New CancelEventArgs())
+                   Assert.Contains("Please enter a valid Byte value! | LPC2xxx Flash Utility - ERROR MESSAGE", Ui.Messages)
+                   Assert.Equal("AB", Window.Cell(5).Text)
+                   Assert.Equal(&HAB, start.Buffer(5))
+                   Window.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RangeOptionsAndTheStartEndRules()
+        Ui.Run(Sub()
+                   Dim Window As Flash_Buffer = FlashWindow()
+                   Window._RangeOption_1.Checked = True
+                   Window.BufferStart.Text = "&H10"
+                   Ui.Invoke(Window, "BufferStart_Validating", Window.BufferStart, New CancelEventArgs())
+                   Window.BufferEnd.Text = "&H15"
+                   Ui.Invoke(Window, "BufferEnd_Validating", Window.BufferEnd, New CancelEventArgs())
+                   Assert.Equal("&H00000010", Window.BufferStart.Text)
+                   Assert.Equal("&H00000017", Window.BufferEnd.Text)
+                   Window.BufferEnd.Text = "&H8"
+                   Ui.Invoke(Window, "BufferEnd_Validating", Window.BufferEnd, New CancelEventArgs())
+                   Assert.Equal("&H00000013", Window.BufferEnd.Text)
+                   Window.BufferEnd.Text = "&H7D000"
+                   Ui.Invoke(Window, "BufferEnd_Validating", Window.BufferEnd, New CancelEventArgs())
+                   Assert.Contains("Please enter a valid Flash address! | LPC2xxx Flash Utility - ERROR MESSAGE", Ui.Messages)
+                   Window._RangeOption_0.Checked = True
+                   Assert.Equal("&H0007CFFF", Window.BufferEnd.Text)
+                   Assert.False(Window.BufferEnd.Enabled)
+                   Window._RangeOption_1.Checked = True
+                   Assert.Equal("&H00000010", Window.BufferStart.Text)
+                   Assert.Equal("&H00000013", Window.BufferEnd.Text)
+                   Window.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FillSetsTheRange()
+        Ui.Run(Sub()
+                   Dim Flash As Flash_Buffer = FlashWindow()
+                   start.MinAdd = &H10
+                   start.MaxAdd = &H1F
+                   Flash.FillVal.Text = "5a"
+                   Ui.Invoke(Flash, "FillVal_Validating", Flash.FillVal, New CancelEventArgs())
+                   Flash.FillButton.PerformClick()
+                   Assert.Equal("5A", Flash.Cell(&H1F).Text)
+                   Assert.True(start.Buffer.Skip(&H10).Take(16).All(Function(B) B = &H5A))
+                   Assert.NotEqual(&H5A, start.Buffer(&H20))
+                   Flash.Close()
+                   Dim Ram As RAM_Buffer = RamWindow()
+                   start.MinRAMAdd = &H40000100
+                   start.MaxRAMAdd = &H40000103
+                   Ram.FillVal.Text = "C3"
+                   Ram.FillButton.PerformClick()
+                   Assert.True(start.RAMBuffer.Skip(&H100).Take(4).All(Function(B) B = &HC3))
+                   Assert.NotEqual(&HC3, start.RAMBuffer(&H104))
+                   Ram.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SaveThenLoadGivesBackTheSameBytes()
+        Ui.Run(Sub()
+                   OnSerial().Device.Text = "LPC2148"
+                   Dim Name As String = IO.Path.GetFullPath("saved.hex")
+                   Dim Flash As Flash_Buffer = FlashWindow()
+                   Dim Pattern() As Byte = Enumerable.Range(0, 40).Select(Function(i) CByte(i * 7 And &HFF)).ToArray()
+                   Array.Copy(Pattern, 0, start.Buffer, &HFFF0, 40)
+                   start.MinAdd = &HFFF0
+                   start.MaxAdd = &H10017
+                   IO.File.Delete(Name)
+                   Choose(Flash.CommonDialog1Save, Name)
+                   Flash.SaveButton.PerformClick()
+                   Assert.Contains(":020000040001F9", IO.File.ReadAllLines(Name))
+                   Assert.Equal(":00000001FF", IO.File.ReadAllLines(Name).Last())
+                   Array.Clear(start.Buffer, &HFFF0, 40)
+                   Choose(Flash.CommonDialog1Open, Name)
+                   Flash.LoadButton.PerformClick()
+                   Assert.Equal(Pattern, start.Buffer.Skip(&HFFF0).Take(40).ToArray())
+                   Assert.Equal(&HFFF0, start.MinAdd)
+                   Assert.Equal(&H10017, start.MaxAdd)
+                   Flash.Close()
+                   Dim Ram As RAM_Buffer = RamWindow()
+                   Array.Copy(Pattern, 0, start.RAMBuffer, &H300, 40)
+                   start.MinRAMAdd = &H40000300
+                   start.MaxRAMAdd = &H40000327
+                   IO.File.Delete(Name)
+                   Choose(Ram.CommonDialog1Save, Name)
+                   Ram.SaveButton.PerformClick()
+                   Array.Clear(start.RAMBuffer, &H300, 40)
+                   Choose(Ram.CommonDialog1Open, Name)
+                   Ram.LoadButton.PerformClick()
+                   Assert.Equal(Pattern, start.RAMBuffer.Skip(&H300).Take(40).ToArray())
+                   Assert.Equal("&H40000300", Ram.BufferStart.Text)
+                   Assert.Equal("&H40000327", Ram.BufferEnd.Text)
+                   Ram.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub VectorCalcMakesTheVectorsSumToZero()
+        Ui.Run(Sub()
+                   Dim Window As Flash_Buffer = FlashWindow()
+                   For i As Integer = 0 To 31
+                       start.Buffer(i) = CByte(i * 13 And &HFF)
+                   Next
+                   Window.CalcButton.PerformClick()
+                   Dim Sum As Long = 0
+                   For Word As Integer = 0 To 7
+                       Sum += BitConverter.ToUInt32(start.Buffer, Word * 4)
+                   Next
+                   Assert.Equal(0L, Sum And &HFFFFFFFFL)
+                   Assert.Equal(Hex(start.Buffer(20)).PadLeft(2, "0"c), Window.Cell(20).Text)
+                   Window.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub UploadAndDownloadAgainstTheBoard()
+        Ui.Run(Sub()
+                   OnSerial().Device.Text = "LPC2148"
+                   Dim Flash As Flash_Buffer = FlashWindow()
+                   start.MinAdd = 0
+                   start.MaxAdd = &HFF
+                   For i As Integer = 0 To &HFF
+                       start.Buffer(i) = CByte(255 - i)
+                   Next
+                   Flash.UploadButton.PerformClick()
+                   Assert.Equal("Buffer Upload Successfully Completed", Flash.StatusBar1.Text)
+                   Assert.Equal(start.Buffer.Take(256), Board.Flash.Take(256))
+                   Board.Flash(&H80) = &H42
+                   Flash.DownloadButton.PerformClick()
+                   Assert.Equal("42", Flash.Cell(&H80).Text)
+                   Flash.Close()
+                   Dim Ram As RAM_Buffer = RamWindow()
+                   start.MinRAMAdd = &H40000200
+                   start.MaxRAMAdd = &H400002FF
+                   For i As Integer = &H200 To &H2FF
+                       start.RAMBuffer(i) = CByte(i And &HFF)
+                   Next
+                   Ram.UploadButton.PerformClick()
+                   Assert.Equal("Buffer Upload Successfully Completed", Ram.StatusBar1.Text)
+                   Assert.Equal(start.RAMBuffer.Skip(&H200).Take(256), Board.Ram.Skip(&H200).Take(256))
+                   Board.Ram(&H210) = &H99
+                   Ram.DownloadButton.PerformClick()
+                   Assert.Equal(&H99, start.RAMBuffer(&H210))
+                   Ram.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RunFromAddressSendsTheMode()
+        Ui.Run(Sub()
+                   OnSerial()
+                   Dim Window As Flash_Buffer = FlashWindow()
+                   Board.Runs.Clear()
+                   Window.RunAddress.Text = "&H00000100"
+                   Window._ExeMode_1.Checked = True
+                   Window.Run_Button.PerformClick()
+                   Window._ExeMode_0.Checked = True
+                   Window.Run_Button.PerformClick()
+                   Assert.Equal({"256 A", "256 T"}, Board.Runs)
+                   Assert.Equal("Running from Device Memory", Window.StatusBar1.Text)
+                   Window.Close()
+               End Sub)
+    End Sub
+
+End Class
