@@ -289,4 +289,9 @@ Partial Friend Class Form1
         Me.Close()
     End Sub
 
+    ' What the shared routines report goes to the status strip's own Text; its label is what shows.
+    Private Sub StatusBar1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StatusBar1.TextChanged
+        StatusBarLabel.Text = StatusBar1.Text
+    End Sub
+
 End Class

@@ -458,6 +458,11 @@ DoSave:
         End Select
     End Sub
 
+    ' What the shared routines report goes to the status strip's own Text; its label is what shows.
+    Private Sub StatusBar1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StatusBar1.TextChanged
+        _StatusBar1_Panel1.Text = StatusBar1.Text
+    End Sub
+
     ''' <summary>
     ''' Shows the range in BufferStart and BufferEnd and 32 rows of 16 bytes from DisplayStart:
     ''' the row's address, a cell a byte and the bytes as text, with "." for one that can't be

@@ -13,7 +13,10 @@ Friend Module BoardLink
         Directory.CreateDirectory(Folder)
         Environment.CurrentDirectory = Folder
         Dim Socat As Process = Process.Start(New ProcessStartInfo("socat", "pty,raw,echo=0,link=COM1 pty,raw,echo=0,link=board.tty") With {.UseShellExecute = False})
-        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() Socat.Kill()
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub()
+                                                            Socat.Kill()
+                                                            Directory.Delete(Folder, True)
+                                                        End Sub
         Do Until File.Exists("board.tty")
             Threading.Thread.Sleep(20)
         Loop

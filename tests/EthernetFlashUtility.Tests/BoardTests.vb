@@ -93,7 +93,7 @@ Public Class BoardTests
         Ui.Run(Sub()
                    Dim Window As Form1 = OnSerial()
                    Window.Reset_Button.PerformClick()
-                   Assert.Equal("Running from Device Memory", Window.StatusBar1.Text)
+                   Assert.Equal("Running from Device Memory", Window.StatusBarLabel.Text)
                    Window.Hex_File_Name.Text = HexFile(Code())
                    Window.Auto_Exec.CheckState = CheckState.Checked
                    Window.Upload_Button.PerformClick()

@@ -186,7 +186,7 @@ Public Class BufferWindowTests
                        start.Buffer(i) = CByte(255 - i)
                    Next
                    Flash.UploadButton.PerformClick()
-                   Assert.Equal("Buffer Upload Successfully Completed", Flash.StatusBar1.Text)
+                   Assert.Equal("Buffer Upload Successfully Completed", Flash.StatusBarLabel.Text)
                    Assert.Equal(start.Buffer.Take(256), Board.Flash.Take(256))
                    Board.Flash(&H80) = &H42
                    Flash.DownloadButton.PerformClick()
@@ -199,7 +199,7 @@ Public Class BufferWindowTests
                        start.RAMBuffer(i) = CByte(i And &HFF)
                    Next
                    Ram.UploadButton.PerformClick()
-                   Assert.Equal("Buffer Upload Successfully Completed", Ram.StatusBar1.Text)
+                   Assert.Equal("Buffer Upload Successfully Completed", Ram._StatusBar1_Panel1.Text)
                    Assert.Equal(start.RAMBuffer.Skip(&H200).Take(256), Board.Ram.Skip(&H200).Take(256))
                    Board.Ram(&H210) = &H99
                    Ram.DownloadButton.PerformClick()
@@ -220,7 +220,7 @@ Public Class BufferWindowTests
                    Window._ExeMode_0.Checked = True
                    Window.Run_Button.PerformClick()
                    Assert.Equal({"256 A", "256 T"}, Board.Runs)
-                   Assert.Equal("Running from Device Memory", Window.StatusBar1.Text)
+                   Assert.Equal("Running from Device Memory", Window.StatusBarLabel.Text)
                    Window.Close()
                End Sub)
     End Sub
