@@ -89,11 +89,14 @@ Public Class MenuAndEventTests
     End Sub
 
     <Fact>
-    Public Sub ExitClosesTheWindow()
+    Public Sub ExitClosesTheWindowAndItsLink()
         Ui.Run(Sub()
-                   Dim Window As Form1 = MainWindow()
+                   Dim Window As Form1 = OnSerial()
+                   Window.Device_ID.PerformClick()
+                   Assert.True(Window.SerialPort1.IsOpen)
                    Window.ExitMenu.PerformClick()
                    Assert.False(Window.Visible)
+                   Assert.False(Window.SerialPort1.IsOpen)
                End Sub)
     End Sub
 
