@@ -14,6 +14,9 @@ Public NotInheritable Class OBSARIASplash
 
         Me.Version.Text = "V " & My.Application.Info.Version.Major & "." & My.Application.Info.Version.Minor & "." & My.Application.Info.Version.Revision
 
+        ' The link has the focus, so the form sees a key only ahead of its controls.
+        Me.KeyPreview = True
+
     End Sub
 
     ''' <summary>

@@ -72,20 +72,24 @@ Public Class MenuAndEventTests
     <Fact>
     Public Sub AboutShowsTheSplashUntilItIsClicked()
         Dim Title As String = Nothing
+        Dim Ticks As Integer = 0
         Ui.Run(Sub()
                    Dim Window As Form1 = MainWindow()
-                   Dim Clicker As New System.Windows.Forms.Timer With {.Interval = 300}
+                   Dim Clicker As New System.Windows.Forms.Timer With {.Interval = 500}
                    AddHandler Clicker.Tick, Sub()
-                                                Clicker.Stop()
+                                                Ticks += 1
                                                 Dim Splash As OBSARIASplash = Application.OpenForms.OfType(Of OBSARIASplash)().First()
                                                 Title = Splash.ApplicationTitle.Text
-                                                Ui.Invoke(Splash, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0))
+                                                ' A splash that the click left open is closed on the next tick.
+                                                If Ticks = 1 Then Ui.Invoke(Splash, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0)) Else Splash.Close()
                                             End Sub
                    Clicker.Start()
                    Window.AboutMenu.PerformClick()
+                   Clicker.Stop()
                    Assert.Empty(Application.OpenForms.OfType(Of OBSARIASplash)())
                End Sub)
         Assert.False(String.IsNullOrEmpty(Title))
+        Assert.Equal(1, Ticks)
     End Sub
 
     <Fact>
