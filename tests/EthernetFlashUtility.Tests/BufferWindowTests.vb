@@ -2,10 +2,6 @@ Imports System.ComponentModel
 
 Public Class BufferWindowTests
 
-    Private Shared Sub Choose(ByVal Dialog As FileDialog, ByVal Name As String)
-        Dialog.FileName = Name
-    End Sub
-
     <Fact>
     Public Sub FlashWindowOpensFromItsMenuAndShowsALoadedFile()
         Ui.Run(Sub()
@@ -13,7 +9,7 @@ Public Class BufferWindowTests
                    Dim Window As Flash_Buffer = FlashWindow()
                    Assert.True(Window.Visible)
                    Assert.False(MainWindow().Enabled)
-                   Choose(Window.CommonDialog1Open, HexFile(Code()))
+                   Window.CommonDialog1Open.FileName = HexFile(Code())
                    Window.LoadButton.PerformClick()
                    Assert.Equal("&H0000 0010", Window.Address(1).Text)
                    Assert.Equal("11", Window.Cell(17).Text)
@@ -34,7 +30,7 @@ Public Class BufferWindowTests
                    OnSerial().Device.Text = "LPC2148"
                    Dim Window As RAM_Buffer = RamWindow()
                    Assert.False(MainWindow().Enabled)
-                   Choose(Window.CommonDialog1Open, HexFile(Code(), &H40000200))
+                   Window.CommonDialog1Open.FileName = HexFile(Code(), &H40000200)
                    Window.LoadButton.PerformClick()
                    Assert.Equal("&H40000200", Window.BufferStart.Text)
                    Ui.Invoke(Window, "VScroll1_Change", &H20)
@@ -129,12 +125,12 @@ Public Class BufferWindowTests
                    start.MinAdd = &HFFF0
                    start.MaxAdd = &H10017
                    IO.File.Delete(Name)
-                   Choose(Flash.CommonDialog1Save, Name)
+                   Flash.CommonDialog1Save.FileName = Name
                    Flash.SaveButton.PerformClick()
                    Assert.Contains(":020000040001F9", IO.File.ReadAllLines(Name))
                    Assert.Equal(":00000001FF", IO.File.ReadAllLines(Name).Last())
                    Array.Clear(start.Buffer, &HFFF0, 40)
-                   Choose(Flash.CommonDialog1Open, Name)
+                   Flash.CommonDialog1Open.FileName = Name
                    Flash.LoadButton.PerformClick()
                    Assert.Equal(Pattern, start.Buffer.Skip(&HFFF0).Take(40).ToArray())
                    Assert.Equal(&HFFF0, start.MinAdd)
@@ -145,10 +141,10 @@ Public Class BufferWindowTests
                    start.MinRAMAdd = &H40000300
                    start.MaxRAMAdd = &H40000327
                    IO.File.Delete(Name)
-                   Choose(Ram.CommonDialog1Save, Name)
+                   Ram.CommonDialog1Save.FileName = Name
                    Ram.SaveButton.PerformClick()
                    Array.Clear(start.RAMBuffer, &H300, 40)
-                   Choose(Ram.CommonDialog1Open, Name)
+                   Ram.CommonDialog1Open.FileName = Name
                    Ram.LoadButton.PerformClick()
                    Assert.Equal(Pattern, start.RAMBuffer.Skip(&H300).Take(40).ToArray())
                    Assert.Equal("&H40000300", Ram.BufferStart.Text)
