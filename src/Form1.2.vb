@@ -485,7 +485,7 @@ ISPErrorHandler:
 	''' <summary>
 	''' Reads below address 64 go through with the vectors mapped by MapVectors(1). The rest are
 	''' read after MapVectors(0). With start 0 and Length 200, the first read covers 64 bytes from 0
-	''' and the second covers 136 bytes from 64.
+	''' and the second covers 136 bytes from 64. A range that ends below 64 needs no second read.
 	''' </summary>
 	Private Function DownloadMemory(ByRef start As Integer, ByRef Length As Integer, ByRef Offset As Integer, ByRef tBuffer() As Byte, ByRef tBufferChange() As Boolean, ByRef Bar As ProgressBar, ByRef Status As StatusStrip) As Boolean
 		Dim ByteCNTCheckSum As Integer
@@ -505,7 +505,7 @@ ISPErrorHandler:
 			If OK Then
 				OK = MapVectors(0)
 			End If
-			If OK Then
+			If OK And Length > Length1 Then
 				OK = DownloadM(64, Length - Length1, Offset, tBuffer, tBufferChange, Bar, Status)
 			End If
 		Else

@@ -187,6 +187,11 @@ Public Class BufferWindowTests
                    Board.Flash(&H80) = &H42
                    Flash.DownloadButton.PerformClick()
                    Assert.Equal("42", Flash.Cell(&H80).Text)
+                   start.MaxAdd = &H1F
+                   Board.Flash(&H10) = &H5C
+                   Flash.DownloadButton.PerformClick()
+                   Assert.Equal("Memory Download Succeeded", Flash.StatusBarLabel.Text)
+                   Assert.Equal("5C", Flash.Cell(&H10).Text)
                    Flash.Close()
                    Dim Ram As RAM_Buffer = RamWindow()
                    start.MinRAMAdd = &H40000200
