@@ -22,11 +22,17 @@ Partial Friend Class Flash_Buffer
 		'Check to see that this gives a multiple of 4 bytes
 		
 		NewNum = start.MaxAdd - start.MinAdd + 1
-		' Flash writes go in 4-byte units, so the range length is rounded up by moving only the
-		' end address. With MinAdd 0 and MaxAdd 9 the length is 10, so MaxAdd becomes 9 + 4 - 2 =
-		' 11, a length of 12.
+		' Flash writes go in 4-byte units, so the range length is rounded up by moving the end
+		' address. With MinAdd 0 and MaxAdd 9 the length is 10, so MaxAdd becomes 9 + 4 - 2 = 11, a
+		' length of 12. Where that would pass the buffer, the range ends at the buffer's last byte
+		' and the start is lowered to a multiple of 4.
 		If (NewNum Mod 4) <> 0 Then
-			start.MaxAdd = start.MaxAdd + 4 - (NewNum Mod 4)
+			If start.MaxAdd + 4 - (NewNum Mod 4) < start.MaxSize Then
+				start.MaxAdd = start.MaxAdd + 4 - (NewNum Mod 4)
+			Else
+				start.MaxAdd = start.MaxSize - 1
+				start.MinAdd = start.MinAdd - (start.MinAdd Mod 4)
+			End If
 			If Not Refreshing Then RefreshDisplay()
 		End If
 		GoTo done
@@ -54,10 +60,14 @@ done:
 		'Check to see that this gives a multiple of 4 bytes
 		
 		NewNum = start.MaxAdd - start.MinAdd + 1
-		' The same 4-byte rounding applies after the start moves. It always extends the end and
-		' never lowers the start.
+		' The same 4-byte rounding applies after the start moves.
 		If (NewNum Mod 4) <> 0 Then
-			start.MaxAdd = start.MaxAdd + 4 - (NewNum Mod 4)
+			If start.MaxAdd + 4 - (NewNum Mod 4) < start.MaxSize Then
+				start.MaxAdd = start.MaxAdd + 4 - (NewNum Mod 4)
+			Else
+				start.MaxAdd = start.MaxSize - 1
+				start.MinAdd = start.MinAdd - (start.MinAdd Mod 4)
+			End If
 			If Not Refreshing Then RefreshDisplay()
 		End If
 		GoTo done
@@ -194,7 +204,7 @@ done:
         CommonDialog1Open.FilterIndex = 1
         CommonDialog1Save.FilterIndex = 1
         CommonDialog1Open.ShowReadOnly = False
-        CommonDialog1Open.ShowDialog()
+        If CommonDialog1Open.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         CommonDialog1Save.FileName = CommonDialog1Open.FileName
         f2l = CommonDialog1Open.FileName
         If f2l <> "" Then
@@ -286,7 +296,7 @@ Again:
         CommonDialog1Open.FilterIndex = 1
         CommonDialog1Save.FilterIndex = 1
         CommonDialog1Open.ShowReadOnly = False
-        CommonDialog1Save.ShowDialog()
+        If CommonDialog1Save.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         CommonDialog1Open.FileName = CommonDialog1Save.FileName
         s2f = CommonDialog1Open.FileName
         On Error GoTo done
@@ -300,7 +310,7 @@ Again:
 done: 
         FileClose(1)
         On Error GoTo hell2
-        ' An empty name, from a cancelled dialog, also fails the open above. The check here then
+        ' An empty name also fails the open above. The check here then
         ' skips the save.
         If s2f <> "" Then
             Result = Form1.SaveFlashBuffer(s2f, StatusBar1)
