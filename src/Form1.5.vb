@@ -121,7 +121,7 @@ Partial Friend Class Form1
 					End If
 					' RunAddChange limits this warning to one per load.
 					If RAM = True And RunAddChange = False Then
-						If (AdOffset + ByteCount < &H40000200 And AdOffset > &H4000011F) Or (AdOffset + ByteCount + 1 > &H40000000 + start.RAMSize - 288) Then
+						If (AdOffset < &H40000200 And AdOffset + ByteCount > &H40000120) Or (AdOffset + ByteCount + 1 > &H40000000 + start.RAMSize - 288) Then
 							Answer = MsgBox("Code in Boot Loader RAM Area (&H40000120 - &H400001FF) or Boot Loader Stack Area (Top 288 Bytes of RAM) will be Ignored!", MsgBoxStyle.Exclamation + MsgBoxStyle.OKOnly, "Ethernet Flash Utility - WARNING")
 							RunAddChange = True
 						End If
@@ -208,6 +208,9 @@ Partial Friend Class Form1
 				End If
 			End If
 		Loop 
+		If FoundEOF = False Then
+			GoTo LoadError
+		End If
 		
 		FileClose(1)
 		' The used range is padded up to whole 4-byte words by raising MaxAddress, so 0 to 9 (10
