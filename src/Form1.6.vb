@@ -439,8 +439,8 @@ Partial Friend Class Form1
                 SectorModel = 0
 
                 '-------------------------------------------------
-                If Val(EndSector.Text) > 8 Then
-                    EndSector.Text = 8
+                If Val(EndSector.Text) > 6 Then
+                    EndSector.Text = 6
                 End If
 
                 If Val(StartSector.Text) > Val(EndSector.Text) Then
@@ -682,7 +682,7 @@ Partial Friend Class Form1
 
     ''' <summary>
     ''' Inverse of SectorNumber: the first byte of Sector under SectorModel. Sectors past the
-    ''' layout, 17 and up for layout 1 or 27 and up for layout 2, return 0. Layout 0 has no upper
+    ''' layout, 17 and up for layout 1 or 28 and up for layout 2, return 0. Layout 0 has no upper
     ''' bound.
     ''' </summary>
     Private Function StartOfSector(ByRef Sector As Byte) As Integer
@@ -720,7 +720,7 @@ Partial Friend Class Form1
                 ' Sector 21 gives 13 * 0x8000 + 0x8000 = 0x70000.
                 a = (Sector - 8) * &H8000 + &H8000
             End If
-            If Sector >= 22S And Sector < 27S Then
+            If Sector >= 22S And Sector < 28S Then
                 ' Sector 26 gives 4 * 0x1000 + 0x78000 = 0x7C000.
                 a = (Sector - 22) * &H1000 + &H78000
             End If
@@ -769,7 +769,7 @@ Partial Friend Class Form1
                 ' 0x78000.
                 a = ((Sector - 8) + 1) * &H8000 + &H8000 - 1
             End If
-            If Sector >= 22S And Sector < 27S Then
+            If Sector >= 22S And Sector < 28S Then
                 ' Sector 26 gives 5 * 0x1000 + 0x78000 - 1 = 0x7CFFF, the MaxAdd of a chip with
                 ' 0x7D000 bytes of flash.
                 a = ((Sector - 22) + 1) * &H1000 + &H78000 - 1
