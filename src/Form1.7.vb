@@ -39,7 +39,6 @@ Partial Friend Class Form1
         Comm_Speed.Enabled = True
         DTR_RTS_Box.Enabled = True
         XTAL_Freq.Enabled = True
-        Reset_Button.Enabled = True
         BufferMenu.Enabled = True
         InitNetworkTest.Enabled = False
 
