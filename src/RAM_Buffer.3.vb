@@ -37,11 +37,18 @@ Partial Friend Class RAM_Buffer
         End If
 
         ' The range length is rounded up to whole 4-byte words by moving the end. For example,
-        ' &H40000000 to &H40000005 is 6 bytes, so the end becomes &H40000007 (8 bytes).
+        ' &H40000000 to &H40000005 is 6 bytes, so the end becomes &H40000007 (8 bytes). Where that
+        ' would pass the end of RAM, the range ends at the last RAM byte and the start is lowered
+        ' to a multiple of 4.
         ToValue = MaxRAMAdd - MinRAMAdd + 1
 
         If ToValue Mod 4 <> 0 Then
-            MaxRAMAdd = MaxRAMAdd + (4 - (ToValue Mod 4))
+            If MaxRAMAdd + (4 - (ToValue Mod 4)) < &H40000000 + RAMSize Then
+                MaxRAMAdd = MaxRAMAdd + (4 - (ToValue Mod 4))
+            Else
+                MaxRAMAdd = &H40000000 + RAMSize - 1
+                MinRAMAdd = MinRAMAdd - (MinRAMAdd Mod 4)
+            End If
             If Not Refreshing Then
                 RefreshDisplay()
             End If
@@ -87,11 +94,16 @@ CancelEdit:
         End If
 
 
-        ' Rounding always moves the end, never the start.
+        ' The same rounding applies after the start moves.
         ToValue = MaxRAMAdd - MinRAMAdd + 1
 
         If ToValue Mod 4 <> 0 Then
-            MaxRAMAdd = MaxRAMAdd + (4 - (ToValue Mod 4))
+            If MaxRAMAdd + (4 - (ToValue Mod 4)) < &H40000000 + RAMSize Then
+                MaxRAMAdd = MaxRAMAdd + (4 - (ToValue Mod 4))
+            Else
+                MaxRAMAdd = &H40000000 + RAMSize - 1
+                MinRAMAdd = MinRAMAdd - (MinRAMAdd Mod 4)
+            End If
             If Not Refreshing Then
                 RefreshDisplay()
             End If
@@ -273,7 +285,7 @@ CancelChange:
         CommonDialog1Save.FilterIndex = 1
         CommonDialog1Open.ShowReadOnly = False   'Do not diplay readonly option
         'Get the filename
-        CommonDialog1Open.ShowDialog()
+        If CommonDialog1Open.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
 
         'Set the same file to apply to the save dialogue
         CommonDialog1Save.FileName = CommonDialog1Open.FileName
@@ -393,7 +405,7 @@ SaveAgain:
         CommonDialog1Open.ShowReadOnly = False
 
         'Get the filename
-        CommonDialog1Save.ShowDialog()
+        If CommonDialog1Save.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
 
         'Set the same file to apply to the save dialogue
         CommonDialog1Open.FileName = CommonDialog1Save.FileName
@@ -401,8 +413,8 @@ SaveAgain:
 
         Filename = CommonDialog1Open.FileName
 
-        ' Opening for input only tests whether the file exists. A missing file, or an empty name
-        ' after a cancelled dialog, raises an error and jumps to Done without asking.
+        ' Opening for input only tests whether the file exists. A missing file raises an error and
+        ' jumps to Done without asking.
         On Error GoTo Done
 
 
@@ -423,7 +435,7 @@ Done:
 
         On Error GoTo DoSave
 
-        ' An empty name means the dialog was cancelled, so nothing is written.
+        ' An empty name writes nothing.
         If Filename <> "" Then
             Temp = Form1.SaveRAMBuffer(Filename, StatusBar1)
         End If
