@@ -57,6 +57,10 @@ Public Class BoardTests
                    Window.Upload_Button.PerformClick()
                    Assert.Equal("File Upload Successfully Completed", Window.StatusBarLabel.Text)
                    AssertUploaded()
+                   IO.File.WriteAllLines(Window.Hex_File_Name.Text, IO.File.ReadAllLines(Window.Hex_File_Name.Text).Where(Function(Line) Line <> ":00000001FF"))
+                   Window.Upload_Button.PerformClick()
+                   Assert.Equal("File Upload Failed", Window.StatusBarLabel.Text)
+                   Assert.Contains("Invalid or unsupported HEX file! | Ethernet Flash Utility - ERROR MESSAGE", Ui.Messages)
                End Sub)
     End Sub
 

@@ -40,6 +40,9 @@ Public Class BufferWindowTests
                    Window.LoadButton.PerformClick()
                    Assert.Equal("&H40000000", Window.BufferStart.Text)
                    Assert.Equal("&H40007FFF", Window.BufferEnd.Text)
+                   Window.CommonDialog1Open.FileName = HexFile(Code(), &H400001F8)
+                   Window.LoadButton.PerformClick()
+                   Assert.Contains("Code in Boot Loader RAM Area (&H40000120 - &H400001FF) or Boot Loader Stack Area (Top 288 Bytes of RAM) will be Ignored! | Ethernet Flash Utility - WARNING", Ui.Messages)
                    Window.Close()
                    Assert.True(MainWindow().Enabled)
                End Sub)
@@ -86,7 +89,26 @@ Public Class BufferWindowTests
                    Window._RangeOption_1.Checked = True
                    Assert.Equal("&H00000010", Window.BufferStart.Text)
                    Assert.Equal("&H00000013", Window.BufferEnd.Text)
+                   Window.BufferStart.Text = "&H11"
+                   Ui.Invoke(Window, "BufferStart_Validating", Window.BufferStart, New CancelEventArgs())
+                   Window.BufferEnd.Text = "&H7CFFF"
+                   Ui.Invoke(Window, "BufferEnd_Validating", Window.BufferEnd, New CancelEventArgs())
+                   Assert.Equal("&H00000010", Window.BufferStart.Text)
+                   Assert.Equal("&H0007CFFF", Window.BufferEnd.Text)
+                   Window.BufferStart.Text = "&H7CF05"
+                   Ui.Invoke(Window, "BufferStart_Validating", Window.BufferStart, New CancelEventArgs())
+                   Assert.Equal("&H0007CF04", Window.BufferStart.Text)
+                   Assert.Equal("&H0007CFFF", Window.BufferEnd.Text)
                    Window.Close()
+                   Dim Ram As RAM_Buffer = RamWindow()
+                   Ram._RangeOption_1.Checked = True
+                   Ram.BufferEnd.Text = "&H40007FFF"
+                   Ui.Invoke(Ram, "BufferEnd_Validating", Ram.BufferEnd, New CancelEventArgs())
+                   Ram.BufferStart.Text = "&H40007F05"
+                   Ui.Invoke(Ram, "BufferStart_Validating", Ram.BufferStart, New CancelEventArgs())
+                   Assert.Equal("&H40007F04", Ram.BufferStart.Text)
+                   Assert.Equal("&H40007FFF", Ram.BufferEnd.Text)
+                   Ram.Close()
                End Sub)
     End Sub
 
@@ -135,6 +157,14 @@ Public Class BufferWindowTests
                    Assert.Equal(Pattern, start.Buffer.Skip(&HFFF0).Take(40).ToArray())
                    Assert.Equal(&HFFF0, start.MinAdd)
                    Assert.Equal(&H10017, start.MaxAdd)
+                   start.Buffer(&HFFF0) = &HEE
+                   IO.File.Delete(Name)
+                   Ui.Cancelling = True
+                   Flash.LoadButton.PerformClick()
+                   Flash.SaveButton.PerformClick()
+                   Ui.Cancelling = False
+                   Assert.Equal(&HEE, start.Buffer(&HFFF0))
+                   Assert.False(IO.File.Exists(Name))
                    Flash.Close()
                    Dim Ram As RAM_Buffer = RamWindow()
                    Array.Copy(Pattern, 0, start.RAMBuffer, &H300, 40)
@@ -149,6 +179,14 @@ Public Class BufferWindowTests
                    Assert.Equal(Pattern, start.RAMBuffer.Skip(&H300).Take(40).ToArray())
                    Assert.Equal("&H40000300", Ram.BufferStart.Text)
                    Assert.Equal("&H40000327", Ram.BufferEnd.Text)
+                   start.RAMBuffer(&H300) = &HEE
+                   IO.File.Delete(Name)
+                   Ui.Cancelling = True
+                   Ram.LoadButton.PerformClick()
+                   Ram.SaveButton.PerformClick()
+                   Ui.Cancelling = False
+                   Assert.Equal(&HEE, start.RAMBuffer(&H300))
+                   Assert.False(IO.File.Exists(Name))
                    Ram.Close()
                End Sub)
     End Sub

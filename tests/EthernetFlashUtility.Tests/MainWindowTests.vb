@@ -50,6 +50,20 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub DeviceChoiceSetsItsSectorLimits()
+        Ui.Run(Sub()
+                   Dim Window As Form1 = MainWindow()
+                   Window.EndSector.Text = "8"
+                   Window.Device.Text = "LPC2109"
+                   Assert.Equal("6", Window.EndSector.Text)
+                   Window.Device.Text = "LPC2378"
+                   Assert.Equal(&H7D000, Ui.Invoke(Window, "StartOfSector", CByte(27)))
+                   Assert.Equal(&H7DFFF, Ui.Invoke(Window, "EndOfSector", CByte(27)))
+                   Window.Device.Text = "LPC2148"
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub NetworkLinkRefusesABadField()
         Ui.Run(Sub()
                    Dim Window As Form1 = MainWindow()
@@ -163,6 +177,7 @@ Public Class MenuAndEventTests
                    Window.DTR_RTS_Box.CheckState = CheckState.Unchecked
                    Assert.True(Window.Auto_Exec.Enabled)
                    Window.Serial.Checked = True
+                   Assert.False(Window.Reset_Button.Enabled)
                End Sub)
     End Sub
 

@@ -4,10 +4,12 @@ Imports System.Threading
 ''' <summary>
 ''' Runs every test body on one thread that owns all the windows, as the program's own thread does.
 ''' While a body runs, a timer closes each message box the program shows (answering with its first
-''' button) and keeps its text and caption, and accepts an open-file dialog with the name set before.
+''' button) and keeps its text and caption, and accepts an open-file dialog with the name set before,
+''' or cancels it while Cancelling is set.
 ''' </summary>
 Public Module Ui
     Public ReadOnly Messages As New List(Of String)
+    Public Cancelling As Boolean
     Private ReadOnly Work As New System.Collections.Concurrent.BlockingCollection(Of Action)
     Private Closer As System.Windows.Forms.Timer
 
@@ -30,6 +32,7 @@ Public Module Ui
         Dim Done As New ManualResetEventSlim
         Work.Add(Sub()
                      Messages.Clear()
+                     Cancelling = False
                      Closer.Start()
                      Try
                          Body()
@@ -65,7 +68,8 @@ Public Module Ui
                 Open.Close()
             ElseIf Open.Modal Then
                 For Each Button As Button In Descendants(Open).OfType(Of Button)()
-                    If Button.Text.Replace("&", "") = "Open" Or Button.Text.Replace("&", "") = "Save" Then Button.PerformClick()
+                    Dim Name As String = Button.Text.Replace("&", "")
+                    If If(Cancelling, Name = "Cancel", Name = "Open" Or Name = "Save") Then Button.PerformClick()
                 Next
             End If
         Next
