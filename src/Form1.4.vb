@@ -578,7 +578,7 @@ ExitValidate:
 		' End of Reset Target Board
 		On Error GoTo SyncError
 		' Marks all 516096 bytes (126 blocks of 4096) as changed after every new connection.
-		For Regs = 0 To 516095
+		For Regs = 0 To MaxFlash - 1
 			BufferChange(Regs) = True
 		Next Regs
 		OperationOK = CommSyncOut("?")

@@ -612,7 +612,7 @@ Partial Friend Class Form1
         '---------------------------------------------------------
 
         '| очищаем буфер контроллера
-        For y = 0 To 516095
+        For y = 0 To MaxFlash - 1
             ' Fills 516096 bytes, which is 0x7E000, the largest MaxSize set above, whatever chip
             ' was chosen. 0xFF is the value of erased flash, and every byte is also flagged in
             ' BufferChange.
@@ -621,7 +621,7 @@ Partial Friend Class Form1
         Next y
 
         '| очищаем буфер озу контроллера
-        For y = 0 To 131071
+        For y = 0 To MaxRAM - 1
             ' Fills 131072 bytes (0x20000), twice the largest RAMSize set above.
             start.RAMBuffer(y) = &HFF
             start.RAMBufferChange(y) = True
