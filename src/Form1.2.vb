@@ -564,15 +564,13 @@ ISPErrorHandler:
 	''' Both link types use &amp;H40000200. When neither is checked the result is 0.
 	''' </summary>
 	Private Function RAM_Offset_start() As Integer
-		Dim temp As Integer
 		If (Serial.Checked = True) Then
-			temp = &H40000200 'Serial,USB base ram address
+			RAM_Offset_start = SERIAL_RAM_OFFSET 'Serial,USB base ram address
 		ElseIf (Network.Checked = True) Then
-			temp = &H40000200 'Network
+			RAM_Offset_start = NETWORK_RAM_OFFSET 'Network
 		Else
-			temp = 0
+			RAM_Offset_start = 0
 		End If
-		RAM_Offset_start = temp
 	End Function
 	
 	''' <summary>
