@@ -41,7 +41,7 @@ Partial Friend Class Form1
 		' Bytes that no record writes stay at FF.
 		For i = 0 To MemSize - 1
 			tBuffer(i) = &HFFs
-			tBufferChange(AdOffset + i) = True
+			tBufferChange(i) = True
 		Next i
 		
 		' A bad hex digit in any field also raises an error and lands in LoadError.
