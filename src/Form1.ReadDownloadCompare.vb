@@ -343,7 +343,7 @@ ISPErrorHandler:
 		
 		'Checking  "0"
 		If OK And ReadSTR = "0" & vbCrLf Then
-			Dim last_start As Integer
+			Dim last_start As Integer = start
 			' Each line carries up to 45 bytes, so one checksum block covers 20 * 45 = 900 bytes.
 			For i = start To start + Length - 1 Step 45
 				
@@ -512,7 +512,7 @@ ISPErrorHandler:
 			OK = DownloadM(start, Length, Offset, tBuffer, tBufferChange, Bar, Status)
 		End If
 		
-		DownloadMemory = True
+		DownloadMemory = OK
 		
 	End Function
 	
