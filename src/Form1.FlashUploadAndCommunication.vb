@@ -131,8 +131,8 @@ CommFailure:
 		MinSector = Int(MinAdd / 4096)
 		ActualSector = SectorNumber(MaxAdd)
 		Sector = SectorNumber(MinAdd)
-		' Erasing starts at sector 0 here, not at the sector of MinAdd as in Upload_Button_Click.
-		If OperationOK Then OperationOK = EraseFlash(0, ActualSector, False, Status)
+		' As in Upload_Button_Click, erasing starts at the sector of MinAdd.
+		If OperationOK Then OperationOK = EraseFlash(Sector, ActualSector, False, Status)
 		If OperationOK Then
 			Bar.Maximum = MaxAdd / 4
 			Bar.Minimum = MinAdd / 4
