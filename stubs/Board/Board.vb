@@ -17,7 +17,7 @@ Public Class Board
     Public PartId As String = "67305253"
     Public BootMajor As String = "2"
     Public BootMinor As String = "12"
-    ''' <summary>When above 0, the data line received with this number (counted from 1) gets line noise.</summary>
+    ''' <summary>When above 0, the data line received or sent with this number (counted from 1) gets line noise.</summary>
     Public NoisyLine As Integer
     ''' <summary>Every "G" as "address mode".</summary>
     Public ReadOnly Runs As New List(Of String)
@@ -334,6 +334,8 @@ Public Class Board
                     Data(i) = Chip.Peek(Here + i)
                     Sum += Data(i)
                 Next
+                Chip.DataLines += 1
+                If Chip.DataLines = Chip.NoisyLine Then Data(0) = CByte(Data(0) Xor &H10)
                 Answer({Encode(Data)})
                 Here += Count
                 Left -= Count

@@ -230,6 +230,22 @@ Public Class BufferWindowTests
                    Flash.DownloadButton.PerformClick()
                    Assert.Equal("Memory Download Succeeded", Flash.StatusBarLabel.Text)
                    Assert.Equal("5C", Flash.Cell(&H10).Text)
+                   start.MinAdd = &H1000
+                   start.MaxAdd = &H13FF
+                   For i As Integer = &H1000 To &H13FF
+                       start.Buffer(i) = CByte(i * 3 And &HFF)
+                   Next
+                   Dim Sent() As Byte = start.Buffer.Skip(&H1000).Take(&H400).ToArray()
+                   Flash.UploadButton.PerformClick()
+                   Assert.Equal(&H5C, Board.Flash(&H10))
+                   Array.Clear(start.Buffer, &H1000, &H400)
+                   Board.NoisyLine = CInt(GetType(Stand_In.Board).GetField("DataLines", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Board)) + 1
+                   Flash.DownloadButton.PerformClick()
+                   Assert.Equal("Memory Download Succeeded", Flash.StatusBarLabel.Text)
+                   Assert.Equal(Sent, start.Buffer.Skip(&H1000).Take(&H400).ToArray())
+                   start.MinAdd = &H7D000
+                   start.MaxAdd = &H7D0FF
+                   Assert.False(CBool(MainWindow().ReadFlash2Buffer(Flash.Label4, Flash.ProgressBar1, Flash.StatusBar1)))
                    Flash.Close()
                    Dim Ram As RAM_Buffer = RamWindow()
                    start.MinRAMAdd = &H40000200
