@@ -46,6 +46,11 @@ Friend Module BoardLink
         Return Window
     End Function
 
+    ''' <summary>Has the stand-in garble the next data line it receives or sends.</summary>
+    Public Sub GarbleNextDataLine()
+        Board.NoisyLine = CInt(GetType(Stand_In.Board).GetField("DataLines", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Board)) + 1
+    End Sub
+
     ''' <summary>Writes Data from address Base (within one 64 KB page) as an Intel HEX file and gives its name.</summary>
     Public Function HexFile(ByVal Data() As Byte, Optional ByVal Base As Integer = 0) As String
         Dim Name As String = Path.GetFullPath("test.hex")

@@ -156,7 +156,7 @@ Public Class BoardTests
                    Window.Hex_File_Name.Text = HexFile(Code())
                    Board.NoisyLine = Integer.MaxValue
                    Window.Device_ID.PerformClick()
-                   Board.NoisyLine = CInt(GetType(Stand_In.Board).GetField("DataLines", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Board)) + 1
+                   GarbleNextDataLine()
                    Window.Upload_Button.PerformClick()
                    Assert.Equal("File Upload Successfully Completed", Window.StatusBarLabel.Text)
                    AssertUploaded()

@@ -239,7 +239,7 @@ Public Class BufferWindowTests
                    Flash.UploadButton.PerformClick()
                    Assert.Equal(&H5C, Board.Flash(&H10))
                    Array.Clear(start.Buffer, &H1000, &H400)
-                   Board.NoisyLine = CInt(GetType(Stand_In.Board).GetField("DataLines", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Board)) + 1
+                   GarbleNextDataLine()
                    Flash.DownloadButton.PerformClick()
                    Assert.Equal("Memory Download Succeeded", Flash.StatusBarLabel.Text)
                    Assert.Equal(Sent, start.Buffer.Skip(&H1000).Take(&H400).ToArray())
